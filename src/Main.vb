@@ -25,7 +25,7 @@ Public Class Main
             Label3.Text = Format(LMTDH, "standard")
 
         Catch ex As Exception
-            MsgBox(ex, MsgBoxStyle.Critical)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub

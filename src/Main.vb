@@ -18,10 +18,10 @@ Public Class Main
             ' Log mean of the two end differences. Example: 100, 60, 20, 40 give differences 80
             ' and 20, so (80-20)/ln(4) = 43.28. Equal differences give 0/0, which is NaN in Double
             ' and does not throw.
-            LMTDC = ((Math.Abs((Temp1 - Temp3)) - Math.Abs((Temp2 - Temp4))) / Math.Log(Math.Abs(Temp1 - Temp3) / Math.Abs(Temp2 - Temp4)))
+            LMTDC = (Math.Abs(Temp1 - Temp3) - Math.Abs(Temp2 - Temp4)) / Math.Log(Math.Abs(Temp1 - Temp3) / Math.Abs(Temp2 - Temp4))
             Label4.Text = Format(LMTDC, "standard")
 
-            LMTDH = ((Math.Abs((Temp1 - Temp4)) - Math.Abs((Temp2 - Temp3))) / Math.Log(Math.Abs(Temp1 - Temp4) / Math.Abs(Temp2 - Temp3)))
+            LMTDH = (Math.Abs(Temp1 - Temp4) - Math.Abs(Temp2 - Temp3)) / Math.Log(Math.Abs(Temp1 - Temp4) / Math.Abs(Temp2 - Temp3))
             Label3.Text = Format(LMTDH, "standard")
 
         Catch ex As Exception
